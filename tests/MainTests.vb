@@ -82,6 +82,7 @@ Public Class MainTests
     <Fact>
     Public Sub NumberTypedPast255EndsAt255()
         Dim red = Find(Of NumericUpDown)("RedNum")
+        'Typed key by key into the box's edit field, as a user does; reading Value then validates the text.
         For Each typed In {"3", "30", "300"}
             red.Controls(1).Text = typed
         Next

@@ -11,7 +11,7 @@ Dim Blue As Integer = 0
     ''' <summary>
     ''' Each control assignment below fires its handler, which also sets the paired control.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles Me.Load
         MenuStrip1.Renderer = New MyRenderer()
         'Background comp
         PictureBox1.BackColor = Color.FromArgb(Alpha, Red, Green, Blue)
@@ -85,25 +85,25 @@ Dim Blue As Integer = 0
     ''' Setting the track value raises its ValueChanged, which writes the same number back here. The
     ''' loop ends because a control raises no event when given the value it already holds.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles AlphaNum.ValueChanged
+    Private Sub AlphaNum_ValueChanged(sender As Object, e As EventArgs) Handles AlphaNum.ValueChanged
         Alpha = Convert.ToInt32(AlphaNum.Value)
         AlphaTrack.Value = Alpha
         ChangeColor()
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles RedNum.ValueChanged
+    Private Sub RedNum_ValueChanged(sender As Object, e As EventArgs) Handles RedNum.ValueChanged
         Red = Convert.ToInt32(RedNum.Value)
         RedTrack.Value = Red
         ChangeColor()
     End Sub
 
-    Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles GreenNum.ValueChanged
+    Private Sub GreenNum_ValueChanged(sender As Object, e As EventArgs) Handles GreenNum.ValueChanged
         Green = Convert.ToInt32(GreenNum.Value)
         GreenTrack.Value = Green
         ChangeColor()
     End Sub
 
-    Private Sub NumericUpDown4_ValueChanged(sender As Object, e As EventArgs) Handles BlueNum.ValueChanged
+    Private Sub BlueNum_ValueChanged(sender As Object, e As EventArgs) Handles BlueNum.ValueChanged
         Blue = Convert.ToInt32(BlueNum.Value)
         BlueTrack.Value = Blue
         ChangeColor()
